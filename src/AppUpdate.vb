@@ -1,0 +1,21 @@
+Module AppUpdate
+
+    Dim apppath As String = Application.StartupPath
+    Dim webversionurl As String = "https://updates.example/ServiceUpdate/Version.txt"
+    Dim appversion As String = My.Application.Info.Version.ToString
+    Dim appname As String = (My.Application.Info.AssemblyName)
+
+    Sub checkforupdate()
+
+        ' Quoted so a startup path containing spaces stays one argument.
+        Dim p As String = Chr(34) & Application.StartupPath & "\SFUpdate.exe" & Chr(34)
+
+        ' The updater reads five space-separated arguments in this order; only the app path is
+        ' quoted.
+        Dim args As String = "https://updates.example/ServiceUpdate/" & _
+            " " & Chr(34) & apppath & Chr(34) & " " & appname & " " & appversion & " " & webversionurl
+        System.Diagnostics.Process.Start(p, args)
+
+    End Sub
+
+End Module
