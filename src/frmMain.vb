@@ -301,7 +301,8 @@ Public Class frmMain
 
     ' ---------(On Window Close)---------
     Private Sub frmMain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Call AppClose()
+        ' Application.Exit in AppClose closes this window again; that second closing saves nothing.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Call AppClose()
     End Sub
 
     ' ---------(Add Repair Type)---------

@@ -1,0 +1,105 @@
+Imports System.Threading
+Imports Mono.Data.Sqlite
+Imports ServiceCenter
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program, started as its Main starts it, on a thread of its own and a fresh database made
+''' from the shipped schema. Actions run on the program's thread, where My.Forms gives its
+''' default instances; message boxes and file dialogs they open are answered in turn.
+''' </summary>
+Friend NotInheritable Class App
+    Implements IDisposable
+
+    Private Shared ReadOnly DBFile As String = IO.Path.Combine(Application.StartupPath, "Database", "DBMain.accdb")
+    Private ReadOnly thread As Thread
+    Public ReadOnly Main As frmMain
+    ''' <summary>The captions of the message boxes answered, in order.</summary>
+    Public ReadOnly Captions As New List(Of String)
+
+    Public Sub New(ParamArray seedSql As String())
+        mobCONection.CON.Close()
+        IO.File.Delete(DBFile)
+        Execute(IO.File.ReadAllText(IO.Path.Combine(Application.StartupPath, "Database", "DBMain.sql")))
+        For Each statement In seedSql
+            Execute(statement)
+        Next
+        thread = New Thread(Sub() Global.ServiceCenter.My.MyApplication.Main(New String() {}))
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        ' frmMain_Load ends by starting the clock; the message loop may run during Load.
+        Dim until = Date.Now.AddSeconds(30)
+        Do
+            If Date.Now > until Then Throw New TimeoutException("frmMain did not load")
+            Thread.Sleep(50)
+            Main = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
+        Loop Until Main IsNot Nothing AndAlso Main.IsHandleCreated AndAlso CBool(Main.Invoke(Function() Main.Timer1.Enabled))
+    End Sub
+
+    ''' <summary>Runs SQL on the database file, beside the program's own connections.</summary>
+    Public Shared Function Execute(sql As String) As Integer
+        Using connection As New SqliteConnection("Data Source=" & DBFile), command As New SqliteCommand(sql, connection)
+            connection.Open()
+            Return command.ExecuteNonQuery()
+        End Using
+    End Function
+
+    ''' <summary>The first column of the rows a query returns, as text.</summary>
+    Public Shared Function Query(sql As String) As List(Of String)
+        Dim values As New List(Of String)
+        Using connection As New SqliteConnection("Data Source=" & DBFile), command As New SqliteCommand(sql, connection)
+            connection.Open()
+            Using reader = command.ExecuteReader()
+                Do While reader.Read()
+                    values.Add(Convert.ToString(reader(0)))
+                Loop
+            End Using
+        End Using
+        Return values
+    End Function
+
+    ''' <summary>
+    ''' Runs the action on the program's thread; each message box it shows takes the next
+    ''' DialogResult of the answers, each file dialog the next String as its file name.
+    ''' </summary>
+    Public Function Run(Of T)(action As Func(Of T), ParamArray answers As Object()) As T
+        Return CType(Main.Invoke(Function()
+                                     Dim pending As New Queue(Of Object)(answers)
+                                     Using timer As New Windows.Forms.Timer With {.Interval = 100}
+                                         AddHandler timer.Tick, Sub() Answer(pending)
+                                         timer.Start()
+                                         Return action()
+                                     End Using
+                                 End Function), T)
+    End Function
+
+    Public Sub [Do](action As Action, ParamArray answers As Object())
+        Run(Function()
+                action()
+                Return True
+            End Function, answers)
+    End Sub
+
+    Private Sub Answer(pending As Queue(Of Object))
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            Dim kind = box.GetType().Name
+            If kind.Contains("MessageBoxForm") AndAlso pending.Count > 0 AndAlso TypeOf pending.Peek() Is DialogResult Then
+                Captions.Add(box.Text)
+                box.DialogResult = CType(pending.Dequeue(), DialogResult)
+            ElseIf kind.Contains("FileDialog") AndAlso pending.Count > 0 AndAlso TypeOf pending.Peek() Is String Then
+                AnswerFileDialog(box, CStr(pending.Dequeue()))
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub AnswerFileDialog(box As Form, fileName As String)
+        Throw New NotImplementedException(box.GetType().FullName)
+    End Sub
+
+    ''' <summary>Closes the program's main window as a user does, and waits for the program to end.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If thread.IsAlive Then Main.BeginInvoke(New Action(AddressOf Main.Close))
+        If Not thread.Join(30000) Then Throw New TimeoutException("the program did not end")
+    End Sub
+End Class
