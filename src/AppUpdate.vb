@@ -7,8 +7,9 @@ Module AppUpdate
 
     Sub checkforupdate()
 
-        ' Quoted so a startup path containing spaces stays one argument.
-        Dim p As String = Chr(34) & Application.StartupPath & "\SFUpdate.exe" & Chr(34)
+        ' Left unquoted: Process.Start takes the file name whole, spaces included, and Mono
+        ' can't find a file name wrapped in quotes.
+        Dim p As String = Application.StartupPath & "\SFUpdate.exe"
 
         ' The updater reads five space-separated arguments in this order; only the app path is
         ' quoted.

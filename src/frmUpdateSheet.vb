@@ -6,11 +6,12 @@ Public Class frmUpdateSheet
     Dim CON As New OleDbConnection(CONStr)
 
     Private Sub btnUSave_Click(sender As Object, e As EventArgs) Handles btnUSave.Click
-        ' The main update runs first; the closing date is written by a second, separate command.
-        UpdateMainDetails()
+        ' CloseCase runs first, so the "Returned" state it selects is written by the main update;
+        ' the closing date is written by a second, separate command.
         If cbUCClose.Checked Then
             CloseCase()
         End If
+        UpdateMainDetails()
         mobCONection.Refresh_DGV()
         MessageBox.Show("Details Update Successfully!", Application.ProductName & " - Success", MessageBoxButtons.OK,
                         MessageBoxIcon.Information)
@@ -109,8 +110,8 @@ Public Class frmUpdateSheet
             End If
             mCmd.ExecuteNonQuery()
             CON.Close()
-            ' This runs after the main update has saved the state, so the new selection is not
-            ' written by this save. The list needs at least five items or this throws.
+            ' This runs before the main update, so the new selection is written by this save. The
+            ' list needs at least five items or this throws.
             cbUReState.SelectedIndex = 4
             mobCONection.DisableAll()
         ElseIf Not cbUCClose.Checked Then

@@ -34,9 +34,9 @@ Module mobCONection
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         ' If the table is empty, nothing is added and the list keeps its current items.
         If Dr.HasRows Then
+            ' The list is emptied first, so calling this again lists each state once.
+            frmNewSheet.cbReState.Items.Clear()
             Do While Dr.Read
-                ' Items are added to whatever the list already holds. Calling this twice on the
-                ' same form lists each state twice.
                 frmNewSheet.cbReState.Items.Add(Dr("state"))
             Loop
         End If
@@ -63,6 +63,7 @@ Module mobCONection
         Dim Command As New OleDb.OleDbCommand(Sql, con)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
+            frmNewSheet.cbEqType.Items.Clear()
             Do While Dr.Read
                 frmNewSheet.cbEqType.Items.Add(Dr("equiType"))
             Loop
@@ -87,6 +88,7 @@ Module mobCONection
         Dim Command As New OleDb.OleDbCommand(Sql, con)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
+            frmNewSheet.cbReType.Items.Clear()
             Do While Dr.Read
                 frmNewSheet.cbReType.Items.Add(Dr("repairType"))
             Loop
@@ -111,6 +113,7 @@ Module mobCONection
         Dim Command As New OleDb.OleDbCommand(Sql, con)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
+            frmNewSheet.cbBrand.Items.Clear()
             Do While Dr.Read
                 frmNewSheet.cbBrand.Items.Add(Dr("brandName"))
             Loop
@@ -135,6 +138,7 @@ Module mobCONection
         Dim Command As New OleDb.OleDbCommand(Sql, con)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
+            frmNewSheet.cbModel.Items.Clear()
             Do While Dr.Read
                 frmNewSheet.cbModel.Items.Add(Dr("modelNo"))
             Loop

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Threading
 Imports Mono.Data.Sqlite
 Imports ServiceCenter
@@ -6,8 +7,8 @@ Imports ServiceCenter
 
 ''' <summary>
 ''' The program, started as its Main starts it, on a thread of its own and a fresh database made
-''' from the shipped schema. Actions run on the program's thread, where My.Forms gives its
-''' default instances; message boxes and file dialogs they open are answered in turn.
+''' from the shipped schema. Actions run on the program's thread, where Forms gives its default
+''' instances; message boxes and file dialogs they open are answered in turn.
 ''' </summary>
 Friend NotInheritable Class App
     Implements IDisposable
@@ -36,6 +37,13 @@ Friend NotInheritable Class App
             Main = Application.OpenForms.OfType(Of frmMain)().FirstOrDefault()
         Loop Until Main IsNot Nothing AndAlso Main.IsHandleCreated AndAlso CBool(Main.Invoke(Function() Main.Timer1.Enabled))
     End Sub
+
+    ''' <summary>The program's default form instances: read them on the program's thread.</summary>
+    Public Shared ReadOnly Property Forms As Global.ServiceCenter.My.MyProject.MyForms
+        Get
+            Return Global.ServiceCenter.My.MyProject.Forms
+        End Get
+    End Property
 
     ''' <summary>Runs SQL on the database file, beside the program's own connections.</summary>
     Public Shared Function Execute(sql As String) As Integer
@@ -87,19 +95,31 @@ Friend NotInheritable Class App
             If kind.Contains("MessageBoxForm") AndAlso pending.Count > 0 AndAlso TypeOf pending.Peek() Is DialogResult Then
                 Captions.Add(box.Text)
                 box.DialogResult = CType(pending.Dequeue(), DialogResult)
-            ElseIf kind.Contains("FileDialog") AndAlso pending.Count > 0 AndAlso TypeOf pending.Peek() Is String Then
+            ElseIf kind = "DialogForm" AndAlso pending.Count > 0 AndAlso TypeOf pending.Peek() Is String Then
                 AnswerFileDialog(box, CStr(pending.Dequeue()))
             End If
         Next
     End Sub
 
+    ' Mono's file dialog: the file name goes in its editable combo box, then Save or Open.
     Private Shared Sub AnswerFileDialog(box As Form, fileName As String)
-        Throw New NotImplementedException(box.GetType().FullName)
+        box.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+        box.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
     End Sub
+
+    ''' <summary>Raises a control's event as a user's action does, through its protected On... method.</summary>
+    Public Shared Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Whether the program's Main returned within 30 seconds.</summary>
+    Public Function Ended() As Boolean
+        Return thread.Join(30000)
+    End Function
 
     ''' <summary>Closes the program's main window as a user does, and waits for the program to end.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         If thread.IsAlive Then Main.BeginInvoke(New Action(AddressOf Main.Close))
-        If Not thread.Join(30000) Then Throw New TimeoutException("the program did not end")
+        If Not Ended() Then Throw New TimeoutException("the program did not end")
     End Sub
 End Class
