@@ -5,6 +5,8 @@ Module SFUpdate
     Sub Main(args As String())
         Dim line As String = String.Join(" ", args)
         Console.WriteLine(line)
-        IO.File.AppendAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SFUpdate.log"), line & Environment.NewLine)
+        ' Started as Folder\SFUpdate.exe, Mono takes the backslash into the file's name.
+        Dim folder = IO.Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\"c, IO.Path.DirectorySeparatorChar))
+        IO.File.AppendAllText(IO.Path.Combine(folder, "SFUpdate.log"), line & Environment.NewLine)
     End Sub
 End Module
