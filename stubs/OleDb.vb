@@ -36,11 +36,10 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameter
-        Public ReadOnly ParameterName As String
-        Public ReadOnly Value As Object
+        Friend ReadOnly Value As Object
 
+        ' The name goes unused: parameters bind by position.
         Public Sub New(name As String, value As Object)
-            ParameterName = name
             Me.Value = value
         End Sub
     End Class
