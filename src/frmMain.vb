@@ -103,6 +103,8 @@ Public Class frmMain
                 Me.tsCBState.Items.Add(RS("state"))
             End While
         End If
+        RS.Close()
+        CON.Close()
     End Sub
 
     '----------DATAGRID HEADER BOLD VIEW----------'
@@ -128,16 +130,16 @@ Public Class frmMain
 
     '----------(Search By Repair State)----------'
     Private Sub tsCBState_DropDownClosed(sender As Object, e As EventArgs) Handles tsCBState.DropDownClosed
-        ' Positions 0 to 9 all filter with LIKE '%text%', so a state whose name is part of another
-        ' also matches it; picking "Done" would also list "Not Done". Position 10 lists
-        ' everything, and any later position leaves the grid as it is. This runs on every close of
-        ' the list, even when the choice didn't change.
+        ' Positions 0 to 9 filter with LIKE on the state's whole name, with no wildcards, so picking
+        ' "Done" doesn't also list "Not Done". Position 10 lists everything, and any later position
+        ' leaves the grid as it is. This runs on every close of the list, even when the choice
+        ' didn't change.
         If Me.tsCBState.SelectedIndex = 0 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
             ' OleDb binds parameters by position, not by name; the single parameter here takes the
-            ' pattern.
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            ' state's name.
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -148,7 +150,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 1 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -157,7 +159,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 2 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -166,7 +168,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 3 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -175,7 +177,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 4 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -184,7 +186,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 5 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -193,7 +195,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 6 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -202,7 +204,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 7 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -211,7 +213,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 8 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -220,7 +222,7 @@ Public Class frmMain
         ElseIf Me.tsCBState.SelectedIndex = 9 Then
             Dim query = "SELECT * FROM tblMainView WHERE state LIKE @State"
             Dim dad As New OleDb.OleDbDataAdapter(query, CON)
-            dad.SelectCommand.Parameters.AddWithValue("@State", "%" & Me.tsCBState.Text & "%")
+            dad.SelectCommand.Parameters.AddWithValue("@State", Me.tsCBState.Text)
             Dim dt As New DataTable
             dad.Fill(dt)
             DGV1.DataSource = dt
@@ -332,13 +334,13 @@ Public Class frmMain
 
     '-------(Enter Key for Update New Sheet Open)-------'
     Private Sub DGV1_KeyDown(sender As Object, e As KeyEventArgs) Handles DGV1.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DGV1.SelectedRows.Count > 0 Then
             ' Marking the key handled stops the grid's own Enter handling, which would move the
             ' selection down a row before SelectedRows(0) is read.
             e.SuppressKeyPress = True
             frmUpdateSheet.Show()
-            ' Needs a selected row. With FullRowSelect and MultiSelect off there is at most one,
-            ' and an empty grid has none.
+            ' With FullRowSelect and MultiSelect off there is at most one selected row; an empty
+            ' grid has none, and then Enter opens nothing.
             frmUpdateSheet.txtUSheetNo.Text = DGV1.SelectedRows(0).Cells(0).Value.ToString
             frmUpdateSheet.dtpUInDate.Text = DGV1.SelectedRows(0).Cells(1).Value.ToString
             frmUpdateSheet.txtUComp.Text = DGV1.SelectedRows(0).Cells(2).Value.ToString
@@ -373,8 +375,8 @@ Public Class frmMain
         End If
 
         ' The grid doesn't delete rows itself because AllowUserToDeleteRows is off. This removes
-        ' the sheet from the database after a Yes, keyed on the sheet number in column 0.
-        If e.KeyCode = Keys.Delete Then
+        ' the selected sheet from the database after a Yes, keyed on the sheet number in column 0.
+        If e.KeyCode = Keys.Delete AndAlso DGV1.SelectedRows.Count > 0 Then
             e.SuppressKeyPress = True
             If (MessageBox.Show("Are you sure you want Delete this Record?", Application.ProductName & " - Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes) Then
 

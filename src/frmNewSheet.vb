@@ -27,9 +27,9 @@ Public Class frmNewSheet
         dtpInDate.Value = Now()
 
         'Load Sheet No.
-        DateTimeNow = DateTime.Now.ToString("ddMMyyyyhhmmss")
-        ' The sheet number is the prefix plus 14 digits in the form ddMMyyyyhhmmss, so two sheets
-        ' opened in the same second get the same number.
+        DateTimeNow = DateTime.Now.ToString("ddMMyyyyHHmmss")
+        ' The sheet number is the prefix plus 14 digits in the form ddMMyyyyHHmmss (24-hour clock),
+        ' so two sheets opened in the same second get the same number.
         txtSheetNo.Text = "DRANETRA-" & DateTimeNow
 
     End Sub
@@ -101,6 +101,7 @@ Public Class frmNewSheet
                 Call SaveContactDetails()
             End If
         End Using
+        CON.Close()
     End Sub
 
     Private Sub SaveContactDetails()
@@ -173,6 +174,7 @@ Public Class frmNewSheet
                 lblMessage.Text = "Company Name and First Name is Available!"
             End If
         End Using
+        CON.Close()
 
     End Sub
 

@@ -71,34 +71,34 @@ Public Class frmSelectContact
     End Sub
 
     Private Sub btn_sc_select_Click(sender As Object, e As EventArgs) Handles btn_sc_select.Click
-        If MessageBox.Show("Are you sure you want Add this Record?", Application.ProductName & " - Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+        If dgv_sc_details.SelectedRows.Count > 0 AndAlso MessageBox.Show("Are you sure you want Add this Record?", Application.ProductName & " - Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             ' If neither sheet is visible, nothing is copied, but the dialog still closes.
             If frmNewSheet.Visible = True Then
-                frmNewSheet.txtCDComp.Text = dgv_sc_details.SelectedRows(0).Cells(1).Value
-                frmNewSheet.txtCDFName.Text = dgv_sc_details.SelectedRows(0).Cells(2).Value
-                frmNewSheet.txtCDLName.Text = dgv_sc_details.SelectedRows(0).Cells(3).Value
-                frmNewSheet.txtCDPhone.Text = dgv_sc_details.SelectedRows(0).Cells(4).Value
-                frmNewSheet.txtCDMobile.Text = dgv_sc_details.SelectedRows(0).Cells(5).Value
-                frmNewSheet.txtCDEmail.Text = dgv_sc_details.SelectedRows(0).Cells(6).Value
-                frmNewSheet.txtCDCity.Text = dgv_sc_details.SelectedRows(0).Cells(7).Value
-                frmNewSheet.txtCDPincode.Text = dgv_sc_details.SelectedRows(0).Cells(8).Value
-                frmNewSheet.txtCDAddress.Text = dgv_sc_details.SelectedRows(0).Cells(9).Value
+                frmNewSheet.txtCDComp.Text = dgv_sc_details.SelectedRows(0).Cells(1).Value.ToString
+                frmNewSheet.txtCDFName.Text = dgv_sc_details.SelectedRows(0).Cells(2).Value.ToString
+                frmNewSheet.txtCDLName.Text = dgv_sc_details.SelectedRows(0).Cells(3).Value.ToString
+                frmNewSheet.txtCDPhone.Text = dgv_sc_details.SelectedRows(0).Cells(4).Value.ToString
+                frmNewSheet.txtCDMobile.Text = dgv_sc_details.SelectedRows(0).Cells(5).Value.ToString
+                frmNewSheet.txtCDEmail.Text = dgv_sc_details.SelectedRows(0).Cells(6).Value.ToString
+                frmNewSheet.txtCDCity.Text = dgv_sc_details.SelectedRows(0).Cells(7).Value.ToString
+                frmNewSheet.txtCDPincode.Text = dgv_sc_details.SelectedRows(0).Cells(8).Value.ToString
+                frmNewSheet.txtCDAddress.Text = dgv_sc_details.SelectedRows(0).Cells(9).Value.ToString
 
             ElseIf frmUpdateSheet.Visible = True Then
-                frmUpdateSheet.txtUComp.Text = dgv_sc_details.SelectedRows(0).Cells(1).Value
-                frmUpdateSheet.txtUFName.Text = dgv_sc_details.SelectedRows(0).Cells(2).Value
-                frmUpdateSheet.txtULName.Text = dgv_sc_details.SelectedRows(0).Cells(3).Value
-                frmUpdateSheet.txtUPhone.Text = dgv_sc_details.SelectedRows(0).Cells(4).Value
-                frmUpdateSheet.txtUMobile.Text = dgv_sc_details.SelectedRows(0).Cells(5).Value
-                frmUpdateSheet.txtUEmail.Text = dgv_sc_details.SelectedRows(0).Cells(6).Value
-                frmUpdateSheet.txtUCity.Text = dgv_sc_details.SelectedRows(0).Cells(7).Value
-                frmUpdateSheet.txtUPincode.Text = dgv_sc_details.SelectedRows(0).Cells(8).Value
-                frmUpdateSheet.txtUAddress.Text = dgv_sc_details.SelectedRows(0).Cells(9).Value
+                frmUpdateSheet.txtUComp.Text = dgv_sc_details.SelectedRows(0).Cells(1).Value.ToString
+                frmUpdateSheet.txtUFName.Text = dgv_sc_details.SelectedRows(0).Cells(2).Value.ToString
+                frmUpdateSheet.txtULName.Text = dgv_sc_details.SelectedRows(0).Cells(3).Value.ToString
+                frmUpdateSheet.txtUPhone.Text = dgv_sc_details.SelectedRows(0).Cells(4).Value.ToString
+                frmUpdateSheet.txtUMobile.Text = dgv_sc_details.SelectedRows(0).Cells(5).Value.ToString
+                frmUpdateSheet.txtUEmail.Text = dgv_sc_details.SelectedRows(0).Cells(6).Value.ToString
+                frmUpdateSheet.txtUCity.Text = dgv_sc_details.SelectedRows(0).Cells(7).Value.ToString
+                frmUpdateSheet.txtUPincode.Text = dgv_sc_details.SelectedRows(0).Cells(8).Value.ToString
+                frmUpdateSheet.txtUAddress.Text = dgv_sc_details.SelectedRows(0).Cells(9).Value.ToString
             End If
 
             Me.Close()
         Else
-            ' Answering No keeps the dialog open on the same selection.
+            ' Answering No, or a search that lists no row, keeps the dialog open on the same selection.
             MessageBox.Show("Operation Cancelled", Application.ProductName & " - Confirm", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
@@ -160,6 +160,19 @@ Public Class frmSelectContact
 
             dgv_sc_details.DataSource = dtset.Tables("tblContactBook").DefaultView
         End If
+        ' A new binding makes new columns, so the hidden first column and the captions and bold
+        ' headers from load are set again.
+        dgv_sc_details.Columns(0).Visible = False
+        dgv_sc_details.Columns(1).HeaderText = "Company Name"
+        dgv_sc_details.Columns(2).HeaderText = "First Name"
+        dgv_sc_details.Columns(3).HeaderText = "Last Name"
+        dgv_sc_details.Columns(4).HeaderText = "Phone No."
+        dgv_sc_details.Columns(5).HeaderText = "Mobile No."
+        dgv_sc_details.Columns(6).HeaderText = "Email"
+        dgv_sc_details.Columns(7).HeaderText = "City"
+        dgv_sc_details.Columns(8).HeaderText = "Pincode"
+        dgv_sc_details.Columns(9).HeaderText = "Address"
+        dgv_header_style()
 
     End Sub
 

@@ -65,8 +65,8 @@ Public Class frmUpdateSheet
         mCmd.Parameters.AddWithValue("@CaseClose", CaseClose)
         mCmd.Parameters.AddWithValue("@SheetNo", txtUSheetNo.Text)
 
-        ' Open is called without a state check, so the shared connection must be closed on entry.
-        CON.Open()
+        ' A save that failed leaves the shared connection open, so it is opened only when closed.
+        If CON.State = ConnectionState.Closed Then CON.Open()
         mCmd.ExecuteNonQuery()
         CON.Close()
     End Sub

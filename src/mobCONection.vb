@@ -27,7 +27,8 @@ Module mobCONection
     End Sub
 
     Public Sub StateView()
-        ' The connection is opened only when closed and is still open when the routine returns.
+        ' The connection is opened only when closed and is still open when the routine returns; the
+        ' reader is closed, so the next command on it can run.
         If con.State = ConnectionState.Closed Then con.Open()
         Dim Sql As String = "SELECT * FROM tblStateView"
         Dim Command As New OleDb.OleDbCommand(Sql, con)
@@ -40,6 +41,7 @@ Module mobCONection
                 frmNewSheet.cbReState.Items.Add(Dr("state"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     ''' <summary>
@@ -55,6 +57,7 @@ Module mobCONection
                 frmUpdateSheet.cbUReState.Items.Add(Dr("state"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub EquiType()
@@ -68,6 +71,7 @@ Module mobCONection
                 frmNewSheet.cbEqType.Items.Add(Dr("equiType"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub UEquiType()
@@ -80,6 +84,7 @@ Module mobCONection
                 frmUpdateSheet.cbUEquType.Items.Add(Dr("equiType"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub RepairType()
@@ -93,6 +98,7 @@ Module mobCONection
                 frmNewSheet.cbReType.Items.Add(Dr("repairType"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub URepairType()
@@ -105,6 +111,7 @@ Module mobCONection
                 frmUpdateSheet.cbUReType.Items.Add(Dr("repairType"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub BrandName()
@@ -118,6 +125,7 @@ Module mobCONection
                 frmNewSheet.cbBrand.Items.Add(Dr("brandName"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub UBrandName()
@@ -130,6 +138,7 @@ Module mobCONection
                 frmUpdateSheet.cbUBrand.Items.Add(Dr("brandName"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub ModelNo()
@@ -143,6 +152,7 @@ Module mobCONection
                 frmNewSheet.cbModel.Items.Add(Dr("modelNo"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     Public Sub UModelNo()
@@ -155,6 +165,7 @@ Module mobCONection
                 frmUpdateSheet.cbUModel.Items.Add(Dr("modelNo"))
             Loop
         End If
+        Dr.Close()
     End Sub
 
     ''' <summary>

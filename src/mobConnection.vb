@@ -7,7 +7,7 @@ Module mobConnection
     Public connStr As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\Database\DBMain.accdb;Jet OLEDB:Database Password=<DB_PASSWORD>;"
     ''' <summary>
     ''' One connection is shared by every routine in this module; each loader opens it only when it
-    ''' is closed and leaves it open afterwards.
+    ''' is closed and leaves it open afterwards, with its reader closed.
     ''' </summary>
     Public CON As New OleDbConnection(connStr)
     Public Sub Refresh_DGV()
@@ -39,6 +39,7 @@ Module mobConnection
                 frmNewSheet.cbReState.Items.Add(DR("state"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     ''' <summary>
@@ -54,6 +55,7 @@ Module mobConnection
                 frmUpdateSheet.cbUReState.Items.Add(DR("state"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub EquiType()
@@ -65,6 +67,7 @@ Module mobConnection
                 frmNewSheet.cbEqType.Items.Add(DR("equiType"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub UEquiType()
@@ -76,6 +79,7 @@ Module mobConnection
                 frmUpdateSheet.cbUEquType.Items.Add(DR("equiType"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub RepairType()
@@ -87,6 +91,7 @@ Module mobConnection
                 frmNewSheet.cbReType.Items.Add(DR("repairType"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub URepairType()
@@ -98,6 +103,7 @@ Module mobConnection
                 frmUpdateSheet.cbUReType.Items.Add(DR("repairType"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub BrandName()
@@ -109,6 +115,7 @@ Module mobConnection
                 frmNewSheet.cbBrand.Items.Add(DR("brandName"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub UBrandName()
@@ -120,6 +127,7 @@ Module mobConnection
                 frmUpdateSheet.cbUBrand.Items.Add(DR("brandName"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub ModelNo()
@@ -131,6 +139,7 @@ Module mobConnection
                 frmNewSheet.cbModel.Items.Add(DR("modelNo"))
             Loop
         End If
+        DR.Close()
 
     End Sub
     Public Sub UModelNo()
@@ -142,6 +151,7 @@ Module mobConnection
                 frmUpdateSheet.cbUModel.Items.Add(DR("modelNo"))
             Loop
         End If
+        DR.Close()
     End Sub
     ''' <summary>
     ''' Locks every editable field on the update form so a loaded sheet can be viewed without

@@ -126,6 +126,10 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        Public Sub Close()
+            rows.Close()
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
             rows.Close()
         End Sub

@@ -19,19 +19,19 @@ Public Class ContactTests
 
     <Fact>
     Public Sub SelectCopiesTheContactIntoTheNewSheetAfterYes()
-        Using app As New App(Contacts)
-            Dim pick = Sub()
+        Using app As New App(Contacts, "INSERT INTO tblContactBook (CompanyName, FirstName) VALUES ('Solo', 'Sam')")
+            Dim pick = Sub(row As Integer)
                            Dim dialog = App.Forms.frmSelectContact
-                           dialog.dgv_sc_details.CurrentCell = dialog.dgv_sc_details.Rows(1).Cells(1)
+                           dialog.dgv_sc_details.CurrentCell = dialog.dgv_sc_details.Rows(row).Cells(1)
                            dialog.btn_sc_select.PerformClick()
                        End Sub
             app.Do(Sub()
-                       Assert.Equal(3, SelectContact(app).dgv_sc_details.RowCount)
+                       Assert.Equal(4, SelectContact(app).dgv_sc_details.RowCount)
                        Assert.False(App.Forms.frmNewSheet.gbContactDetails.Enabled)
                    End Sub)
-            app.Do(pick, DialogResult.No, DialogResult.OK)
+            app.Do(Sub() pick(1), DialogResult.No, DialogResult.OK)
             app.Do(Sub() Assert.True(App.Forms.frmSelectContact.Visible))
-            app.Do(pick, DialogResult.Yes)
+            app.Do(Sub() pick(1), DialogResult.Yes)
             app.Do(Sub()
                        Dim sheet = App.Forms.frmNewSheet
                        Assert.Equal({"Acme", "Ann", "A", "3", "4", "a@a", "Delhi", "110", "Road 2"},
@@ -39,6 +39,10 @@ Public Class ContactTests
                        Assert.True(sheet.gbContactDetails.Enabled)
                        Assert.Empty(Application.OpenForms.OfType(Of frmSelectContact)())
                    End Sub)
+            ' A contact stored with empty fields copies them as empty text.
+            app.Do(Sub() SelectContact(app))
+            app.Do(Sub() pick(3), DialogResult.Yes)
+            app.Do(Sub() Assert.Equal({"Solo", "Sam", ""}, {App.Forms.frmNewSheet.txtCDComp.Text, App.Forms.frmNewSheet.txtCDFName.Text, App.Forms.frmNewSheet.txtCDEmail.Text}))
         End Using
     End Sub
 
@@ -54,8 +58,15 @@ Public Class ContactTests
                            dialog.cb_sc_search_by.SelectedIndex = index
                            dialog.txt_sc_search.Text = texts(index)
                            Assert.Equal({expected(index)}, Rows(dialog.dgv_sc_details, 2))
+                           Assert.False(dialog.dgv_sc_details.Columns(0).Visible)
+                           Assert.Equal("First Name", dialog.dgv_sc_details.Columns(2).HeaderText)
                        Next
-                   End Sub)
+                       ' Select on a search that found nothing asks no confirmation (the Yes would answer one):
+                       ' its one box says Operation Cancelled, and the dialog stays open.
+                       dialog.txt_sc_search.Text = "none"
+                       dialog.btn_sc_select.PerformClick()
+                       Assert.True(dialog.Visible)
+                   End Sub, DialogResult.Yes, DialogResult.OK)
         End Using
     End Sub
 

@@ -40,7 +40,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub StateFilterListsSheetsInTheStateAndAllListsEvery()
-        Using app As New App(Sheets)
+        Using app As New App(Sheets, "INSERT INTO tblMainView (sheetNo, state) VALUES ('S-400', 'Returned Unrepaired')")
             app.Do(Sub()
                        app.Main.tsCBState.SelectedIndex = 4
                        App.Raise(app.Main.tsCBState, "OnDropDownClosed", EventArgs.Empty)
@@ -50,7 +50,7 @@ Public Class MainWindowTests
                        Assert.Equal({"S-100", "S-200"}, SheetNos(app.Main.DGV1))
                        app.Main.tsCBState.SelectedIndex = 10
                        App.Raise(app.Main.tsCBState, "OnDropDownClosed", EventArgs.Empty)
-                       Assert.Equal(3, app.Main.DGV1.RowCount)
+                       Assert.Equal(4, app.Main.DGV1.RowCount)
                    End Sub)
         End Using
     End Sub
@@ -66,9 +66,15 @@ Public Class MainWindowTests
                            app.Main.tsTXTFind.Text = texts(index)
                            Assert.Equal({"S-200"}, SheetNos(app.Main.DGV1))
                        Next
+                       ' Enter and Delete on a search that found nothing do nothing (the Yes would answer a
+                       ' Delete confirmation).
+                       app.Main.tsTXTFind.Text = "none"
+                       App.Raise(app.Main.DGV1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                       App.Raise(app.Main.DGV1, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                       Assert.Empty(Application.OpenForms.OfType(Of frmUpdateSheet)())
                        app.Main.tsCBSearchType.SelectedIndex = 0
                        Assert.False(app.Main.tsTXTFind.Enabled)
-                   End Sub)
+                   End Sub, DialogResult.Yes)
         End Using
     End Sub
 

@@ -21,7 +21,8 @@ Public Class NewSheetTests
                                       Dim sheet = NewSheet(app, "Beta", "Bob")
                                       Assert.Equal(11, sheet.cbReState.Items.Count)
                                       Assert.Equal({"Laptop"}, sheet.cbEqType.Items.Cast(Of String)())
-                                      Assert.Matches("^DRANETRA-\d{14}$", sheet.txtSheetNo.Text)
+                                      ' The number is the moment the sheet opened, on the 24-hour clock.
+                                      Assert.InRange(Date.ParseExact(sheet.txtSheetNo.Text, "'DRANETRA-'ddMMyyyyHHmmss", Nothing), Date.Now.AddSeconds(-5), Date.Now)
                                       Dim boxes = {sheet.txtCDLName, sheet.txtCDPhone, sheet.txtCDMobile, sheet.txtCDEmail, sheet.txtCDCity, sheet.txtCDPincode, sheet.txtCDAddress,
                                                    sheet.txtSerialImei, sheet.txtEst, sheet.txtNonComp, sheet.txtAccDeli, sheet.txtDeReport, sheet.txtGenState}
                                       For index = 0 To boxes.Length - 1
