@@ -131,7 +131,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            rows.Close()
+            Close()
         End Sub
     End Class
 
