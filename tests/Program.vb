@@ -6,6 +6,19 @@ Imports ServiceCenter
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
+''' Runs the tests. The runner returns with a watchdog just queued on the thread pool. Under Mono,
+''' ending before that thread has begun its wait can abort it inside a timer and crash the exit
+''' (SIGABRT) after every test has passed, so the start gives it a moment first.
+''' </summary>
+Friend Module Start
+    Function Main(args As String()) As Integer
+        Dim result = Xunit.Runner.InProc.SystemConsole.ConsoleRunner.Run(args).GetAwaiter().GetResult()
+        Thread.Sleep(200)
+        Return result
+    End Function
+End Module
+
+''' <summary>
 ''' The program, started as its Main starts it, on a thread of its own and a fresh database made
 ''' from the shipped schema. Actions run on the program's thread, where Forms gives its default
 ''' instances; message boxes and file dialogs they open are answered in turn.
