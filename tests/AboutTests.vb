@@ -11,11 +11,13 @@ Public Class AboutTests
                        App.Forms.frmAbout.buttonCheckForUpdate.PerformClick()
                    End Sub)
         End Using
+        ' The updater makes the file before it writes the line, so the wait is for the whole line.
         Dim until = Date.Now.AddSeconds(30)
-        Do Until IO.File.Exists(log) OrElse Date.Now > until
+        Dim line = ""
+        Do Until line.EndsWith(Environment.NewLine) OrElse Date.Now > until
             Threading.Thread.Sleep(100)
+            If IO.File.Exists(log) Then line = IO.File.ReadAllText(log)
         Loop
-        Dim line = IO.File.ReadAllText(log)
         Assert.Contains(Application.StartupPath, line)
         ' My.Application.Info describes the entry assembly: here, the test program.
         Dim entry = Reflection.Assembly.GetEntryAssembly().GetName()
