@@ -11,7 +11,7 @@ Public Class frmMain
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Order matters. The grid must be bound before DGV_Header_Style touches columns 0 to 22,
         ' and StateView must fill the state list before index 10 is selected below.
-        Call DataGridView()
+        Call LoadDataGrid()
         Call StateView()
         Call DGV_Header_Style()
         ' Index 10 is the branch in tsCBState_DropDownClosed that shows every sheet. So
@@ -31,7 +31,7 @@ Public Class frmMain
     ''' Binds every row of tblMainView, sorts by Entry Date and labels the columns. Hidden columns
     ''' stay bound because the edit form reads their cells.
     ''' </summary>
-    Private Sub DataGridView()
+    Private Sub LoadDataGrid()
         Dim query = "SELECT * FROM tblMainView"
         Dim dad As New OleDb.OleDbDataAdapter(query, CON)
         Dim dt As New DataTable("tblMainView")

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 
 Public Class frmNewSheet
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCDClose.Click
+    Private Sub btnCDClose_Click(sender As Object, e As EventArgs) Handles btnCDClose.Click
         Me.Close()
     End Sub
 

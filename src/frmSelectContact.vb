@@ -10,7 +10,7 @@ Public Class frmSelectContact
     ''' DataSource is set. Setting index 0 raises SelectedIndexChanged, which leaves the search box
     ''' disabled.
     ''' </summary>
-    Private Sub frmContact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSelectContact_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         show_contact_book_data()
         dgv_header_style()
         cb_sc_search_by.SelectedIndex = 0
