@@ -2,13 +2,13 @@ Imports System.Data.OleDb
 
 Public Class frmAddBrand
     Private Sub btnBrandSave_Click(sender As Object, e As EventArgs) Handles btnBrandSave.Click
-        Dim INSERTER As String = "Insert into tblBrandName(brandName)Values(@BrandName)"
-        Dim ExecuteNewBrand As New OleDbCommand(INSERTER, CON)
+        Dim query As String = "Insert into tblBrandName(brandName)Values(@BrandName)"
+        Dim cmd As New OleDbCommand(query, CON)
         ' OLE DB binds parameters by position, not name, so add them in placeholder order.
-        ExecuteNewBrand.Parameters.Add(New OleDbParameter("@BrandName", txtAddBrand.Text))
+        cmd.Parameters.Add(New OleDbParameter("@BrandName", txtAddBrand.Text))
         ' Open only when closed, because opening an already open connection throws.
         If CON.State = ConnectionState.Closed Then CON.Open()
-        ExecuteNewBrand.ExecuteNonQuery()
+        cmd.ExecuteNonQuery()
         CON.Close()
         MessageBox.Show("Record has been successfully save", "Save successful", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Call BrandName()

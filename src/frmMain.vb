@@ -92,10 +92,10 @@ Public Class frmMain
     '---------(Load Repair State List)----------'
     Private Sub StateView()
         CON.Open()
-        Dim fdr As String = "SELECT * FROM tblStateView"
-        Dim cmdfdr As New OleDb.OleDbCommand(fdr, CON)
+        Dim query As String = "SELECT * FROM tblStateView"
+        Dim cmd As New OleDb.OleDbCommand(query, CON)
         Dim RS As OleDbDataReader
-        RS = cmdfdr.ExecuteReader
+        RS = cmd.ExecuteReader
         If RS.HasRows Then
             ' Items are appended in the order tblStateView returns them. DropDownClosed acts on
             ' position, not text, so this order decides which entry shows everything.

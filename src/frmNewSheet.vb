@@ -87,10 +87,10 @@ Public Class frmNewSheet
 
     Private Sub InsertContactDetails()
 
-        Dim StInsert As String
-        StInsert = "SELECT CompanyName, FirstName FROM tblContactBook WHERE CompanyName=@CName AND FirstName=@FName"
+        Dim StSelect As String
+        StSelect = "SELECT CompanyName, FirstName FROM tblContactBook WHERE CompanyName=@CName AND FirstName=@FName"
         CON.Open()
-        Dim Cmd As New OleDbCommand(StInsert, CON)
+        Dim Cmd As New OleDbCommand(StSelect, CON)
         Cmd.Parameters.AddWithValue("@CName", txtCDComp.Text)
         Cmd.Parameters.AddWithValue("@FName", txtCDFName.Text)
         Using dr As OleDbDataReader = Cmd.ExecuteReader
@@ -160,12 +160,12 @@ Public Class frmNewSheet
     ''' first name. The label shows red for an existing pair and green otherwise.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Dim StSelectText1 As String = "SELECT * FROM tblContactBook WHERE CompanyName=@CName AND FirstName=@FName"
+        Dim StSelect As String = "SELECT * FROM tblContactBook WHERE CompanyName=@CName AND FirstName=@FName"
         If CON.State = ConnectionState.Closed Then CON.Open()
-        Dim Cmd1 As New OleDbCommand(StSelectText1, CON)
-        Cmd1.Parameters.AddWithValue("@CName", txtCDComp.Text)
-        Cmd1.Parameters.AddWithValue("@FName", txtCDFName.Text)
-        Using dr As OleDbDataReader = Cmd1.ExecuteReader
+        Dim Cmd As New OleDbCommand(StSelect, CON)
+        Cmd.Parameters.AddWithValue("@CName", txtCDComp.Text)
+        Cmd.Parameters.AddWithValue("@FName", txtCDFName.Text)
+        Using dr As OleDbDataReader = Cmd.ExecuteReader
             If dr.HasRows Then
                 lblMessage.ForeColor = Color.Red
                 lblMessage.Text = "Warning - Company Name and First Name Already Exist!"

@@ -43,17 +43,17 @@ Public Class frmSelectContact
 
         dgv_sc_details.AutoResizeColumns()
 
-        Dim sss As String = "SELECT * FROM tblContactBook"
+        Dim sql2 As String = "SELECT * FROM tblContactBook"
 
-        Dim dada As OleDbDataAdapter = New OleDbDataAdapter(sss, CON)
-        Dim dtt As OleDbCommand = New OleDbCommand(sss, CON)
+        Dim dada As OleDbDataAdapter = New OleDbDataAdapter(sql2, CON)
+        Dim command As OleDbCommand = New OleDbCommand(sql2, CON)
 
         If CON.State = ConnectionState.Closed Then
             CON.Open()
         End If
 
-        Dim drr = dtt.ExecuteReader()
-        drr.Read()
+        Dim reader = command.ExecuteReader()
+        reader.Read()
         CON.Close()
 
     End Sub
@@ -124,41 +124,41 @@ Public Class frmSelectContact
 
         If cb_sc_search_by.SelectedIndex = 1 Then
 
-            Dim query As New OleDbCommand("SELECT * FROM tblContactBook WHERE CompanyName LIKE ?", CON)
-            query.Parameters.AddWithValue("@search", "%" & txt_sc_search.Text & "%")
-            Dim datasource As New OleDbDataAdapter(query)
+            Dim cmd As New OleDbCommand("SELECT * FROM tblContactBook WHERE CompanyName LIKE ?", CON)
+            cmd.Parameters.AddWithValue("@search", "%" & txt_sc_search.Text & "%")
+            Dim da As New OleDbDataAdapter(cmd)
 
-            Dim dtset As New DataSet
-            datasource.Fill(dtset, "tblContactBook")
+            Dim ds As New DataSet
+            da.Fill(ds, "tblContactBook")
             ' Fill opens and closes the connection itself only when it starts out closed, so this
             ' Close makes sure it ends up closed either way.
             CON.Close()
 
-            dgv_sc_details.DataSource = dtset.Tables("tblContactBook").DefaultView
+            dgv_sc_details.DataSource = ds.Tables("tblContactBook").DefaultView
 
         ElseIf cb_sc_search_by.SelectedIndex = 2 Then
 
-            Dim query As New OleDbCommand("SELECT * FROM tblContactBook WHERE FirstName LIKE ?", CON)
-            query.Parameters.AddWithValue("@search", "%" & txt_sc_search.Text & "%")
-            Dim datasource As New OleDbDataAdapter(query)
+            Dim cmd As New OleDbCommand("SELECT * FROM tblContactBook WHERE FirstName LIKE ?", CON)
+            cmd.Parameters.AddWithValue("@search", "%" & txt_sc_search.Text & "%")
+            Dim da As New OleDbDataAdapter(cmd)
 
-            Dim dtset As New DataSet
-            datasource.Fill(dtset, "tblContactBook")
+            Dim ds As New DataSet
+            da.Fill(ds, "tblContactBook")
             CON.Close()
 
-            dgv_sc_details.DataSource = dtset.Tables("tblContactBook").DefaultView
+            dgv_sc_details.DataSource = ds.Tables("tblContactBook").DefaultView
 
         ElseIf cb_sc_search_by.SelectedIndex = 3 Then
 
-            Dim query As New OleDbCommand("SELECT * FROM tblContactBook WHERE City LIKE ?", CON)
-            query.Parameters.AddWithValue("@search", "%" & txt_sc_search.Text & "%")
-            Dim datasource As New OleDbDataAdapter(query)
+            Dim cmd As New OleDbCommand("SELECT * FROM tblContactBook WHERE City LIKE ?", CON)
+            cmd.Parameters.AddWithValue("@search", "%" & txt_sc_search.Text & "%")
+            Dim da As New OleDbDataAdapter(cmd)
 
-            Dim dtset As New DataSet
-            datasource.Fill(dtset, "tblContactBook")
+            Dim ds As New DataSet
+            da.Fill(ds, "tblContactBook")
             CON.Close()
 
-            dgv_sc_details.DataSource = dtset.Tables("tblContactBook").DefaultView
+            dgv_sc_details.DataSource = ds.Tables("tblContactBook").DefaultView
         End If
         ' A new binding makes new columns, so the hidden first column and the captions and bold
         ' headers from load are set again.

@@ -11,11 +11,11 @@ Module mobCONection
 
     Public Sub Refresh_DGV()
         Dim Sql As String = "SELECT * FROM tblMainView"
-        Dim Command As New OleDb.OleDbDataAdapter(Sql, CON)
+        Dim Adapter As New OleDb.OleDbDataAdapter(Sql, CON)
         Dim Dt As New DataTable("tblMainView")
         ' Fill opens the connection only if it is closed and then returns it to that state. If a
         ' lookup routine left it open, it stays open.
-        Command.Fill(Dt)
+        Adapter.Fill(Dt)
         ' These routines use the forms' default instances. A form shown through a separately
         ' created instance will not show these changes.
         frmMain.DGV1.DataSource = Dt
