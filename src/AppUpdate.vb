@@ -3,7 +3,7 @@ Module AppUpdate
     Dim apppath As String = Application.StartupPath
     Dim webversionurl As String = "https://updates.example/ServiceUpdate/Version.txt"
     Dim appversion As String = My.Application.Info.Version.ToString
-    Dim appname As String = (My.Application.Info.AssemblyName)
+    Dim appname As String = My.Application.Info.AssemblyName
 
     Sub checkforupdate()
 

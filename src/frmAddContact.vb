@@ -7,7 +7,7 @@ Public Class frmAddContact
         'INSERT DETAILS
         InsertContactDetails()
         ' Shown only after the insert returns without an exception.
-        MessageBox.Show("Record has been successfully Save!", (Application.ProductName + " - Success"), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+        MessageBox.Show("Record has been successfully Save!", Application.ProductName & " - Success", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Close()
 
     End Sub

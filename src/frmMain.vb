@@ -79,7 +79,6 @@ Public Class frmMain
 
         'Count total record'
         Dim query1 = "SELECT * FROM tblMainView"
-        Dim da1 As OleDbDataAdapter = New OleDbDataAdapter(query1, CON)
         Dim sqlcomm As OleDbCommand = New OleDbCommand(query1, CON)
         Dim sdr As OleDbDataReader
 
@@ -281,7 +280,7 @@ Public Class frmMain
         If My.Settings.HasSetDefaults Then
             Me.Location = My.Settings.Location
             Me.WindowState = My.Settings.WindowState
-            Me.Size = My.Settings.size
+            Me.Size = My.Settings.Size
         End If
     End Sub
 

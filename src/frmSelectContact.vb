@@ -45,7 +45,6 @@ Public Class frmSelectContact
 
         Dim sql2 As String = "SELECT * FROM tblContactBook"
 
-        Dim dada As OleDbDataAdapter = New OleDbDataAdapter(sql2, CON)
         Dim command As OleDbCommand = New OleDbCommand(sql2, CON)
 
         If CON.State = ConnectionState.Closed Then

@@ -50,7 +50,6 @@ Public Class frmShowContact
 
         '*** Close connection to tblContactBook
         Dim sql2 As String = "SELECT * FROM tblContactBook"
-        Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(sql2, mobCONection.CON)
         Dim command As New OleDbCommand(sql2, mobCONection.CON)
 
         If mobCONection.CON.State = ConnectionState.Closed Then

@@ -23,14 +23,6 @@ Public Class frmUpdateSheet
     End Sub
 
     Private Sub UpdateMainDetails()
-        Dim CaseClose As Boolean
-        If cbUCClose.Checked Then
-            CaseClose = True
-        ElseIf cbUCClose.Checked = False Then
-            CaseClose = False
-        Else
-            CaseClose = False
-        End If
         Dim mSQL As String = "UPDATE tblMainView SET entryDate=@EntryDate,compName=@CompName,firstName=@FirstName," &
             "lastName=@LastName,phoneNo=@PhoneNo,mobileNo=@MobileNo,email=@Email,city=@City,pincode=@Pincode," &
             "address=@Address,repType=@RepType,state=@State,equiType=@EquiType,brandName=@BrandName," &
@@ -62,7 +54,7 @@ Public Class frmUpdateSheet
         mCmd.Parameters.AddWithValue("@AccDeliv", txtUAccDel.Text)
         mCmd.Parameters.AddWithValue("@DeReport", txtUDeRep.Text)
         mCmd.Parameters.AddWithValue("@GenState", txtUGenState.Text)
-        mCmd.Parameters.AddWithValue("@CaseClose", CaseClose)
+        mCmd.Parameters.AddWithValue("@CaseClose", cbUCClose.Checked)
         mCmd.Parameters.AddWithValue("@SheetNo", txtUSheetNo.Text)
 
         ' A save that failed leaves the shared connection open, so it is opened only when closed.

@@ -3,7 +3,7 @@ Module mobCONection
     ''' The database must sit in a Database folder next to the executable, because the path is built
     ''' from the startup folder.
     ''' </summary>
-    Public connStr As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + Application.StartupPath & "\Database\DBMain.accdb;Jet OLEDB:Database Password=<DATABASE_PASSWORD>;"
+    Public connStr As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\Database\DBMain.accdb;Jet OLEDB:Database Password=<DATABASE_PASSWORD>;"
     ''' <summary>
     ''' Every routine in this module shares this one connection object.
     ''' </summary>
@@ -21,7 +21,7 @@ Module mobCONection
         frmMain.DGV1.DataSource = Dt
         ' Column 1 is the sort key, so the grid shows newest first only while the view's second
         ' column holds the ordering value. Reordering the view's columns changes what gets sorted.
-        frmMain.DGV1.Sort(frmMain.DGV1.Columns.Item(1), System.ComponentModel.ListSortDirection.Descending)
+        frmMain.DGV1.Sort(frmMain.DGV1.Columns(1), System.ComponentModel.ListSortDirection.Descending)
         ' The count is read after binding and sorting, so it reflects the table just filled.
         frmMain.tslRecCount.Text = "Total: " & frmMain.DGV1.RowCount & " Records"
     End Sub
