@@ -29,9 +29,9 @@ Module mobCONection
     Public Sub StateView()
         ' The connection is opened only when closed and is still open when the routine returns; the
         ' reader is closed, so the next command on it can run.
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblStateView"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         ' If the table is empty, nothing is added and the list keeps its current items.
         If Dr.HasRows Then
@@ -48,9 +48,9 @@ Module mobCONection
     ''' This reads the same table as StateView but fills the edit sheet's list.
     ''' </summary>
     Public Sub UStateView()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblStateView"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             Do While Dr.Read
@@ -61,9 +61,9 @@ Module mobCONection
     End Sub
 
     Public Sub EquiType()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblEquiType"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             frmNewSheet.cbEqType.Items.Clear()
@@ -75,9 +75,9 @@ Module mobCONection
     End Sub
 
     Public Sub UEquiType()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblEquiType"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             Do While Dr.Read
@@ -88,9 +88,9 @@ Module mobCONection
     End Sub
 
     Public Sub RepairType()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblRepairType"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             frmNewSheet.cbReType.Items.Clear()
@@ -102,9 +102,9 @@ Module mobCONection
     End Sub
 
     Public Sub URepairType()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblRepairType"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             Do While Dr.Read
@@ -115,9 +115,9 @@ Module mobCONection
     End Sub
 
     Public Sub BrandName()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblBrandName"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             frmNewSheet.cbBrand.Items.Clear()
@@ -129,9 +129,9 @@ Module mobCONection
     End Sub
 
     Public Sub UBrandName()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblBrandName"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             Do While Dr.Read
@@ -142,9 +142,9 @@ Module mobCONection
     End Sub
 
     Public Sub ModelNo()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblModelNo"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             frmNewSheet.cbModel.Items.Clear()
@@ -156,9 +156,9 @@ Module mobCONection
     End Sub
 
     Public Sub UModelNo()
-        If con.State = ConnectionState.Closed Then con.Open()
+        If CON.State = ConnectionState.Closed Then CON.Open()
         Dim Sql As String = "SELECT * FROM tblModelNo"
-        Dim Command As New OleDb.OleDbCommand(Sql, con)
+        Dim Command As New OleDb.OleDbCommand(Sql, CON)
         Dim Dr As OleDb.OleDbDataReader = Command.ExecuteReader
         If Dr.HasRows Then
             Do While Dr.Read
