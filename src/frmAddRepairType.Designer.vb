@@ -24,7 +24,7 @@ Partial Class frmAddRepairType
     Private Sub InitializeComponent()
         Me.btnReSave = New System.Windows.Forms.Button()
         Me.btnReCancel = New System.Windows.Forms.Button()
-        Me.txtAddEquType = New System.Windows.Forms.TextBox()
+        Me.txtAddRepairType = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -47,13 +47,13 @@ Partial Class frmAddRepairType
         Me.btnReCancel.Text = "Cancel"
         Me.btnReCancel.UseVisualStyleBackColor = True
         '
-        'txtAddEquType
+        'txtAddRepairType
         '
-        Me.txtAddEquType.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtAddEquType.Location = New System.Drawing.Point(89, 15)
-        Me.txtAddEquType.Name = "txtAddEquType"
-        Me.txtAddEquType.Size = New System.Drawing.Size(206, 20)
-        Me.txtAddEquType.TabIndex = 9
+        Me.txtAddRepairType.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAddRepairType.Location = New System.Drawing.Point(89, 15)
+        Me.txtAddRepairType.Name = "txtAddRepairType"
+        Me.txtAddRepairType.Size = New System.Drawing.Size(206, 20)
+        Me.txtAddRepairType.TabIndex = 9
         '
         'Label1
         '
@@ -74,7 +74,7 @@ Partial Class frmAddRepairType
         Me.ClientSize = New System.Drawing.Size(307, 80)
         Me.Controls.Add(Me.btnReSave)
         Me.Controls.Add(Me.btnReCancel)
-        Me.Controls.Add(Me.txtAddEquType)
+        Me.Controls.Add(Me.txtAddRepairType)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -91,6 +91,6 @@ Partial Class frmAddRepairType
 
     Friend WithEvents btnReSave As Button
     Friend WithEvents btnReCancel As Button
-    Friend WithEvents txtAddEquType As TextBox
+    Friend WithEvents txtAddRepairType As TextBox
     Friend WithEvents Label1 As Label
 End Class

@@ -12,9 +12,8 @@ Public Class frmAddRepairType
         Dim query As String
         query = "Insert into tblRepairType(repairType)Values(@RepairType)"
         Dim cmd As New OleDbCommand(query, CON)
-        ' The repair type is read from txtAddEquType, this form's only text box; OleDb binds it by
-        ' position, not by name.
-        cmd.Parameters.Add(New OleDbParameter("@RepairType", txtAddEquType.Text))
+        ' OleDb binds the repair type by position, not by name.
+        cmd.Parameters.Add(New OleDbParameter("@RepairType", txtAddRepairType.Text))
         If CON.State = ConnectionState.Closed Then
             CON.Open()
         End If

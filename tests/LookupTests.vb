@@ -12,7 +12,7 @@ Public Class LookupTests
                                  End Sub, DialogResult.OK)
                       End Sub
             add(app.Main.AddStateToolStripMenuItem, Function() App.Forms.frmAddState.txtAddState, Function() App.Forms.frmAddState.btnSave)
-            add(app.Main.AddRepairTypeToolStripMenuItem, Function() App.Forms.frmAddRepairType.txtAddEquType, Function() App.Forms.frmAddRepairType.btnReSave)
+            add(app.Main.AddRepairTypeToolStripMenuItem, Function() App.Forms.frmAddRepairType.txtAddRepairType, Function() App.Forms.frmAddRepairType.btnReSave)
             add(app.Main.AddBrandNameToolStripMenuItem, Function() App.Forms.frmAddBrand.txtAddBrand, Function() App.Forms.frmAddBrand.btnBrandSave)
             add(app.Main.AddSearchTypeToolStripMenuItem, Function() App.Forms.frmAddSearchType.txtAddSearch, Function() App.Forms.frmAddSearchType.btnSTSave)
             add(app.Main.AddModelToolStripMenuItem, Function() App.Forms.frmAddModel.txtAddModelNo, Function() App.Forms.frmAddModel.btnNmSave)
