@@ -25,7 +25,7 @@ Partial Class frmAddSearchType
     Me.Label1 = New System.Windows.Forms.Label
     Me.txtAddSearch = New System.Windows.Forms.TextBox
     Me.btnSTSave = New System.Windows.Forms.Button
-    Me.btnSTCencel = New System.Windows.Forms.Button
+    Me.btnSTCancel = New System.Windows.Forms.Button
     Me.SuspendLayout()
     '
     'Label1
@@ -53,24 +53,24 @@ Partial Class frmAddSearchType
     Me.btnSTSave.Text = "&Save"
     Me.btnSTSave.UseVisualStyleBackColor = True
     '
-    'btnSTCencel
+    'btnSTCancel
     '
-    Me.btnSTCencel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-    Me.btnSTCencel.Location = New System.Drawing.Point(234, 56)
-    Me.btnSTCencel.Name = "btnSTCencel"
-    Me.btnSTCencel.Size = New System.Drawing.Size(75, 23)
-    Me.btnSTCencel.TabIndex = 3
-    Me.btnSTCencel.Text = "&Cancel"
-    Me.btnSTCencel.UseVisualStyleBackColor = True
+    Me.btnSTCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+    Me.btnSTCancel.Location = New System.Drawing.Point(234, 56)
+    Me.btnSTCancel.Name = "btnSTCancel"
+    Me.btnSTCancel.Size = New System.Drawing.Size(75, 23)
+    Me.btnSTCancel.TabIndex = 3
+    Me.btnSTCancel.Text = "&Cancel"
+    Me.btnSTCancel.UseVisualStyleBackColor = True
     '
     'frmAddSearchType
     '
     Me.AcceptButton = Me.btnSTSave
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-    Me.CancelButton = Me.btnSTCencel
+    Me.CancelButton = Me.btnSTCancel
     Me.ClientSize = New System.Drawing.Size(321, 91)
-    Me.Controls.Add(Me.btnSTCencel)
+    Me.Controls.Add(Me.btnSTCancel)
     Me.Controls.Add(Me.btnSTSave)
     Me.Controls.Add(Me.txtAddSearch)
     Me.Controls.Add(Me.Label1)
@@ -89,5 +89,5 @@ Partial Class frmAddSearchType
   Friend WithEvents Label1 As System.Windows.Forms.Label
   Friend WithEvents txtAddSearch As System.Windows.Forms.TextBox
   Friend WithEvents btnSTSave As System.Windows.Forms.Button
-  Friend WithEvents btnSTCencel As System.Windows.Forms.Button
+  Friend WithEvents btnSTCancel As System.Windows.Forms.Button
 End Class

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 Public Class frmAddSearchType
 
-  Private Sub btnSTCencel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSTCencel.Click
+  Private Sub btnSTCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSTCancel.Click
     Me.Close()
   End Sub
 
